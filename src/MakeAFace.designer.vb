@@ -58,7 +58,7 @@ Partial Class MakeAFace
         'picBox
         '
         Me.picBox.BackColor = System.Drawing.Color.White
-        Me.picBox.Location = New System.Drawing.Point(-192, -157)
+        Me.picBox.Location = New System.Drawing.Point(0, 0)
         Me.picBox.Name = "picBox"
         Me.picBox.Size = New System.Drawing.Size(370, 399)
         Me.picBox.TabIndex = 1

@@ -61,6 +61,12 @@ Public Class MakeAFace
         picSmile.BringToFront()
     End Sub
 
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        'opens frown pic in the same mouth box as the smile
+        picSmile.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, "frown.png"))
+        picSmile.BringToFront()
+    End Sub
+
     Private Sub btnNormEyes_Click(sender As Object, e As EventArgs) Handles btnNormEyes.Click
 
         Dim circWidth As Integer
