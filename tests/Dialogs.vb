@@ -19,6 +19,15 @@ Friend Module Dialogs
     Private WithEvents watcher As Timer
 
     Sub New()
+        ' The forms load their pictures from Application.StartupPath, the test host's folder here:
+        ' the placeholders that the build copies beside the tests go there while they run.
+        For Each picture In {"rock.jpg", "paper.jpg", "scissors.jpg", "smile.png", "drop.png", "frown.png"}
+            Dim target = IO.Path.Combine(Application.StartupPath, picture)
+            If Not IO.File.Exists(target) Then
+                IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, picture), target)
+                AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() IO.File.Delete(target)
+            End If
+        Next
         Dim ui As New Threading.Thread(
             Sub()
                 watcher = New Timer With {.Interval = 20, .Enabled = True}
