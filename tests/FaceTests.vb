@@ -1,15 +1,17 @@
 Public Class FaceTests
 
-    Private Shared Sub Pump()
-        For i = 1 To 20
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
-
-    Private Shared Function ScreenColour(at As Point) As Integer
+    ''' <summary>
+    ''' The colour on the screen at a point, read once the messages waiting for the forms have run
+    ''' and it shows the colour expected, or after two seconds.
+    ''' </summary>
+    Private Shared Function ScreenColour(at As Point, expected As Color) As Integer
         Using shot As New Bitmap(1, 1), copier = Graphics.FromImage(shot)
-            copier.CopyFromScreen(at, Point.Empty, New Size(1, 1))
+            For i = 1 To 100
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+                copier.CopyFromScreen(at, Point.Empty, New Size(1, 1))
+                If shot.GetPixel(0, 0).ToArgb() = expected.ToArgb() Then Exit For
+            Next
             Return shot.GetPixel(0, 0).ToArgb()
         End Using
     End Function
@@ -17,22 +19,22 @@ Public Class FaceTests
     <Fact>
     Public Sub OutlineDrawsTheFaceOnTheFormInTheChosenColourAndClearWhitensIt()
         OnUi(Sub()
+                 For Each other In Application.OpenForms.Cast(Of Form).ToList()
+                     other.Hide()
+                 Next
                  Dim face = Forms.MakeAFace
-                 face.Hide()
                  face.Show()
-                 Pump()
                  Assert.True(face.ClientRectangle.Contains(face.picBox.Bounds))
                  Dim centre = face.picBox.PointToScreen(New Point(185, 185))
                  Dim edge = face.picBox.PointToScreen(New Point(20, 185))
                  face.radPurple.Checked = True
+                 Assert.Equal(Color.White.ToArgb(), ScreenColour(centre, Color.White))
                  face.btnOutline.PerformClick()
-                 Pump()
-                 Assert.Equal(Color.Purple.ToArgb(), ScreenColour(centre))
-                 Assert.Equal(Color.Purple.ToArgb(), ScreenColour(edge))
+                 Assert.Equal(Color.Purple.ToArgb(), ScreenColour(centre, Color.Purple))
+                 Assert.Equal(Color.Purple.ToArgb(), ScreenColour(edge, Color.Purple))
                  Assert.Equal(Color.Purple, face.picSmile.BackColor)
                  face.btnClear.PerformClick()
-                 Pump()
-                 Assert.Equal(Color.White.ToArgb(), ScreenColour(centre))
+                 Assert.Equal(Color.White.ToArgb(), ScreenColour(centre, Color.White))
              End Sub)
     End Sub
 
