@@ -63,6 +63,7 @@ Friend Module Dialogs
             If open.Modal Then
                 Dim box = open.Controls.OfType(Of TextBox).FirstOrDefault()
                 If box Is Nothing Then
+                    ' Mono's MessageBox form paints its text itself and keeps it in this field.
                     Said.Add(open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(open))
                     open.Close()
                 Else
