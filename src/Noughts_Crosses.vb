@@ -13,8 +13,7 @@ Public Class Noughts_Crosses
            Line(btn1, btn5, btn9) Or Line(btn3, btn5, btn7) Then
             MessageBox.Show(turn & " wins!")
             NewGame()
-        ElseIf btn1.Text <> "" And btn2.Text <> "" And btn3.Text <> "" And btn4.Text <> "" And btn5.Text <> "" And
-               btn6.Text <> "" And btn7.Text <> "" And btn8.Text <> "" And btn9.Text <> "" Then
+        ElseIf Squares().All(Function(square) square.Text <> "") Then
             MessageBox.Show("Draw!")
             NewGame()
         ElseIf turn = "X" Then
@@ -29,8 +28,12 @@ Public Class Noughts_Crosses
         Return a.Text = turn And b.Text = turn And c.Text = turn
     End Function
 
+    Private Function Squares() As Button()
+        Return {btn1, btn2, btn3, btn4, btn5, btn6, btn7, btn8, btn9}
+    End Function
+
     Private Sub NewGame()
-        For Each square As Button In {btn1, btn2, btn3, btn4, btn5, btn6, btn7, btn8, btn9}
+        For Each square In Squares()
             square.Text = ""
         Next
         turn = "X"
