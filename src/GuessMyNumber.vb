@@ -12,11 +12,19 @@ Public Class GuessMyNumber
             noOfGuesses = noOfGuesses + 1
             lblGuesses.Text = (noOfGuesses)
             Dim Guess As Integer
-            Guess = InputBox("Guess my number")
+            If Not Integer.TryParse(InputBox("Guess my number"), Guess) Then
+                ' Cancel or an answer that is not a whole number is no guess: the token and the
+                ' count are handed back.
+                tokens = tokens + 1
+                lblTokens.Text = (tokens)
+                noOfGuesses = noOfGuesses - 1
+                lblGuesses.Text = (noOfGuesses)
+                Exit Sub
+            End If
             If Guess = randomNumber Then
                 MessageBox.Show("Well done you guessed my number")
                 MessageBox.Show("You guessed my number in " & noOfGuesses & " guesses")
-                Me.Hide()
+                Me.Close()
                 Form1.Show()
             ElseIf Guess > randomNumber Then
                 MessageBox.Show("Wrong, try and guess again. It is lower")
@@ -31,7 +39,7 @@ Public Class GuessMyNumber
 
     ''' <summary>
     ''' Load fires only before the first showing, so a hidden and reshown form keeps its number and
-    ''' guess count.
+    ''' guess count; a win closes the form, so the next opening loads a new game.
     ''' </summary>
     Private Sub GuessMyNumber_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Randomize()

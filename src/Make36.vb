@@ -19,6 +19,7 @@ Public Class Make36
 
         If GlobalVariables.tokens >= 1 Then
 
+            Randomize()
             ' Rnd() is below 1, so each die is 1 to 6; Rnd() = 0.99 gives Int(5.94) + 1 = 6.
             num1 = CType(Int(Rnd() * 6) + 1, Integer)
             num2 = CType(Int(Rnd() * 6) + 1, Integer)

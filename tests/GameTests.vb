@@ -25,6 +25,16 @@ Public Class GameTests
                      Assert.Equal("0", game.lblTokens.Text)
                  Next
                  Assert.Equal(CStr(scores.Max()), game.lblHighScore.Text)
+                 ' Every launch starts the generator from the same seed, as Rnd(-1) does here; the
+                 ' game seeds it from the clock, so two launches roll differently.
+                 Dim rolls As New List(Of String)
+                 For launch = 1 To 2
+                     Rnd(-1)
+                     tokens = 1
+                     game.btnPlay.PerformClick()
+                     rolls.Add(String.Join(",", {game.lblNum1, game.lblNum2, game.lblNum3, game.lblNum4, game.lblNum5, game.lblNum6}.Select(Function(die) die.Text)))
+                 Next
+                 Assert.NotEqual(rolls(0), rolls(1))
              End Sub)
     End Sub
 
@@ -145,6 +155,23 @@ Public Class GameTests
                  Assert.Equal({"Well done you guessed my number", "You guessed my number in 3 guesses"}, Said)
                  Assert.False(game.Visible)
                  Assert.True(Forms.Form1.Visible)
+                 ' Opened again after a win, the game starts over; Cancel or a word is no guess.
+                 Forms.Form1.btnGuess.PerformClick()
+                 game = Forms.GuessMyNumber
+                 Assert.Equal("0", game.lblGuesses.Text)
+                 For Each answer In {"", "seven"}
+                     Said.Clear()
+                     tokens = 1
+                     Answers.Enqueue(answer)
+                     game.btnGuess.PerformClick()
+                     Assert.Empty(Said)
+                     Assert.Equal(1, tokens)
+                     Assert.Equal("1", game.lblTokens.Text)
+                     Assert.Equal("0", game.lblGuesses.Text)
+                 Next
+                 Answers.Enqueue(CStr(Field(game, "randomNumber")))
+                 game.btnGuess.PerformClick()
+                 Assert.Equal("You guessed my number in 1 guesses", Said.Last())
              End Sub)
     End Sub
 End Class
