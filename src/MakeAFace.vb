@@ -56,6 +56,7 @@ Public Class MakeAFace
         Dim SmilePath As String
         SmilePath = "smile.png"
         ' Throws if smile.png is not in the program's folder.
+        picSmile.BackgroundImage?.Dispose()
         picSmile.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, SmilePath))
         'sends to front
         picSmile.BringToFront()
@@ -63,6 +64,7 @@ Public Class MakeAFace
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         'opens frown pic in the same mouth box as the smile
+        picSmile.BackgroundImage?.Dispose()
         picSmile.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, "frown.png"))
         picSmile.BringToFront()
     End Sub
@@ -131,9 +133,10 @@ Public Class MakeAFace
         'clears the face picbox and sends the tear picboxes to the back
         myGraphics = picBox.CreateGraphics
         myGraphics.Clear(Color.White)
-        ' Tears go behind picBox; picSmile is left where it is.
+        ' The tears and the mouth go behind picBox.
         picTear1.SendToBack()
         picTear2.SendToBack()
+        picSmile.SendToBack()
 
     End Sub
 
@@ -143,9 +146,11 @@ Public Class MakeAFace
         TearPath1 = "drop.png"
         'opens tear pics
         TearPath2 = "drop.png"
+        picTear1.BackgroundImage?.Dispose()
         picTear1.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, TearPath1))
         'brings to front
         picTear1.BringToFront()
+        picTear2.BackgroundImage?.Dispose()
         picTear2.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, TearPath2))
         picTear2.BringToFront()
     End Sub

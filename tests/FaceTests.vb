@@ -39,7 +39,7 @@ Public Class FaceTests
     End Sub
 
     <Fact>
-    Public Sub SmileFrownAndTearsPutTheirPicturesInFront()
+    Public Sub SmileFrownAndTearsPutTheirPicturesInFrontAndClearPutsThemBehind()
         OnUi(Sub()
                  Dim face = Forms.MakeAFace
                  face.Show()
@@ -54,6 +54,11 @@ Public Class FaceTests
                          Assert.NotNull(picture.BackgroundImage)
                          Assert.True(face.Controls.GetChildIndex(picture) < face.Controls.GetChildIndex(face.picBox), picture.Name)
                      Next
+                 Next
+                 face.btnSmile.PerformClick()
+                 face.btnClear.PerformClick()
+                 For Each picture In {face.picSmile, face.picTear1, face.picTear2}
+                     Assert.True(face.Controls.GetChildIndex(picture) > face.Controls.GetChildIndex(face.picBox), picture.Name)
                  Next
              End Sub)
     End Sub
