@@ -1,5 +1,5 @@
 Public Class Lucky7
-    Dim points As String
+    Dim points As String = "0"
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If tokens >= 1 Then
             Dim Number1, Number2, Number3 As Integer

@@ -25,6 +25,7 @@ Public Class RockPaperScissors
                 lblTokens.Text = GlobalVariables.tokens
                 Exit Sub
             End If
+            picUser.BackgroundImage?.Dispose()
             picUser.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, userPicture))
 
             Randomize()
@@ -38,6 +39,7 @@ Public Class RockPaperScissors
             ElseIf cpuWeaponStore = 3 Then
                 cpuPicture = "scissors.jpg"
             End If
+            picComputer.BackgroundImage?.Dispose()
             picComputer.BackgroundImage = Image.FromFile(IO.Path.Combine(Application.StartupPath, cpuPicture))
 
             ' Codes are 1 rock, 2 paper, 3 scissors on both sides; matching codes fall through to
