@@ -12,12 +12,13 @@ Public Class GameTests
                  Forms.Make36 = Nothing
                  Dim game = Forms.Make36
                  game.Show()
+                 Dim dieLabels = {game.lblNum1, game.lblNum2, game.lblNum3, game.lblNum4, game.lblNum5, game.lblNum6}
                  Dim scores As New List(Of Integer)
                  For play = 1 To 2
                      Said.Clear()
                      tokens = 1
                      game.btnPlay.PerformClick()
-                     Dim dice = {game.lblNum1, game.lblNum2, game.lblNum3, game.lblNum4, game.lblNum5, game.lblNum6}.Select(Function(die) CInt(die.Text)).ToArray()
+                     Dim dice = dieLabels.Select(Function(die) CInt(die.Text)).ToArray()
                      Assert.All(dice, Sub(die) Assert.InRange(die, 1, 6))
                      scores.Add(dice.Sum())
                      Assert.Equal({"Your score was " & dice.Sum()}, Said)
@@ -32,7 +33,7 @@ Public Class GameTests
                      Rnd(-1)
                      tokens = 1
                      game.btnPlay.PerformClick()
-                     rolls.Add(String.Join(",", {game.lblNum1, game.lblNum2, game.lblNum3, game.lblNum4, game.lblNum5, game.lblNum6}.Select(Function(die) die.Text)))
+                     rolls.Add(String.Join(",", dieLabels.Select(Function(die) die.Text)))
                  Next
                  Assert.NotEqual(rolls(0), rolls(1))
              End Sub)
