@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnTokens.Click
+    Private Sub btnTokens_Click(sender As Object, e As EventArgs) Handles btnTokens.Click
         ' The keypad code turns Get Tokens into the way to TheSecret. lblCode starts as "0000000"
         ' and digits are appended to it, so the code only matches after Clear has been pressed
         ' first.
@@ -31,7 +31,7 @@ Public Class Form1
         MessageBox.Show("Hello " & name1 & ", welcome to Games Hub, a platform built for many simple games, all in one place!")
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btn7s.Click
+    Private Sub btn7s_Click(sender As Object, e As EventArgs) Handles btn7s.Click
         Me.Hide()
         Lucky7.Show()
     End Sub
@@ -41,21 +41,21 @@ Public Class Form1
         RockPaperScissors.Show()
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnGuess.Click
+    Private Sub btnGuess_Click(sender As Object, e As EventArgs) Handles btnGuess.Click
         Me.Hide()
         GuessMyNumber.Show()
     End Sub
 
-    Private Sub Button1_Click_2(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Hide()
         Noughts_Crosses.Show()
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles btn1.Click
+    Private Sub btn1_Click(sender As Object, e As EventArgs) Handles btn1.Click
         lblCode.Text = lblCode.Text & "1"
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles btn2.Click
+    Private Sub btn2_Click(sender As Object, e As EventArgs) Handles btn2.Click
         lblCode.Text = lblCode.Text & "2"
     End Sub
 
@@ -95,7 +95,7 @@ Public Class Form1
         lblCode.Text = lblCode.Text & "0"
     End Sub
 
-    Private Sub Button2_Click_2(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' The menu stays visible here.
         If lblCode.Text = "11081108" Then
             FoundMario.Show()
