@@ -53,11 +53,9 @@ Public Class MakeAFace
 
     Private Sub btnSmile_Click(sender As Object, e As EventArgs) Handles btnSmile.Click
         'opens smile pic
-        Dim SmilePath As String
-        SmilePath = "smile.png"
         ' Throws if smile.png is not in the program's folder.
         picSmile.BackgroundImage?.Dispose()
-        picSmile.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, SmilePath))
+        picSmile.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, "smile.png"))
         'sends to front
         picSmile.BringToFront()
     End Sub
@@ -102,7 +100,6 @@ Public Class MakeAFace
     Private Sub btnSlitEyes_Click(sender As Object, e As EventArgs) Handles btnSlitEyes.Click
 
         Dim x, y, x2, y2 As Integer
-        Dim width As Integer = 50
         myPen = New Pen(Brushes.Brown, 20)
 
         'locations and sizes of slit lines
@@ -142,23 +139,19 @@ Public Class MakeAFace
 
     Private Sub btnTears_Click(sender As Object, e As EventArgs) Handles btnTears.Click
 
-        Dim TearPath1, TearPath2 As String
-        TearPath1 = "drop.png"
         'opens tear pics
-        TearPath2 = "drop.png"
         picTear1.BackgroundImage?.Dispose()
-        picTear1.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, TearPath1))
+        picTear1.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, "drop.png"))
         'brings to front
         picTear1.BringToFront()
         picTear2.BackgroundImage?.Dispose()
-        picTear2.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, TearPath2))
+        picTear2.BackgroundImage = Image.FromFile(Path.Combine(Application.StartupPath, "drop.png"))
         picTear2.BringToFront()
     End Sub
 
     Private Sub btnDiagEyes_Click(sender As Object, e As EventArgs) Handles btnDiagEyes.Click
 
         Dim x, y, x2, y2 As Integer
-        Dim width As Integer = 50
         myPen = New Pen(Brushes.Brown, 20)
 
         'locations and sizes of slit lines
